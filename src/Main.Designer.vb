@@ -8,6 +8,9 @@ Partial Class Main
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Mono's NotifyIcon does not join the container it is given, and one left
+                ' undisposed keeps the process from ending.
+                TrayIcon.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)
