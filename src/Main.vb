@@ -149,7 +149,7 @@ Public Class Main
     End Sub
 
     'Command for the tray icon
-    Private Sub TrayIconMinMaxButton(sender As Object, e As MouseEventArgs) Handles TrayIcon.Click
+    Private Sub TrayIconMinMaxButton(sender As Object, e As MouseEventArgs) Handles TrayIcon.MouseClick
         If e.Button = MouseButtons.Left Then
             If WindowState <> FormWindowState.Minimized Then
                 'If open hide

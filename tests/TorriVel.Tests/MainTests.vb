@@ -15,7 +15,7 @@ Public Class MainTests
             main.SearchText.Text = ""
             AssertListed(main, Files("*"))
             main.SearchText.Text = "nosuchicon"
-            Assert.True(WaitFor(Function() main.NoImageBox.Visible AndAlso Not main.IconPanel.Visible))
+            Assert.True(WaitFor(Function() main.NoImageBox.Visible AndAlso Not main.IconPanel.Visible), "wait1")
         End Using
     End Sub
 
@@ -27,11 +27,48 @@ Public Class MainTests
             ' Every set of the menu finds icons of its own in the shipped IconSets.
             For Each item As ToolStripItem In main.IconSetMenu.Items
                 item.PerformClick()
-                Assert.True(WaitFor(Function() Not main.LoadEvent.Visible))
+                Assert.True(WaitFor(Function() Not main.LoadEvent.Visible), "wait2")
                 Assert.InRange(main.IconPanel.Controls.Count, 1, Files("*").Count() - 1)
             Next
             Raise(main.AllIcons, "OnClick", EventArgs.Empty)
             AssertListed(main, Files("*"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TrayHidesRestoresAndClosesTheProgram()
+        Using main = ShowMain()
+            Dim balloons = 0
+            AddHandler main.TrayIcon.BalloonTipShown, Sub() balloons += 1
+            main.WindowState = FormWindowState.Minimized
+            Assert.True(WaitFor(Function() Not main.Visible))
+            Assert.True(main.TrayIcon.Visible)
+            ' A left click on the tray icon as Mono raises it from the button's release: Click with
+            ' plain EventArgs, then MouseClick. (Mono's Visible stays False after this Show, which
+            ' the Resize handler's Hide undoes while the window is still minimised; on screen the
+            ' window is back.)
+            Raise(main.TrayIcon, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Normal))
+            main.WindowState = FormWindowState.Minimized
+            Assert.True(WaitFor(Function() Not main.Visible))
+            Assert.Equal(1, balloons)
+
+            Dim timedOut = False
+            Dim closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        closer.Stop()
+                                        main.CloseSelrilioToolStripMenuItem.PerformClick()
+                                    End Sub
+            Dim guard As New Timer With {.Interval = 10000}
+            AddHandler guard.Tick, Sub()
+                                       timedOut = True
+                                       Application.ExitThread()
+                                   End Sub
+            closer.Start()
+            guard.Start()
+            Application.Run()
+            guard.Stop()
+            Assert.False(timedOut)
         End Using
     End Sub
 End Class
