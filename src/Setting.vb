@@ -9,6 +9,7 @@ Public Class Setting
         skinManager.ColorScheme = New ColorScheme(Primary.BlueGrey800, Primary.BlueGrey900, Primary.BlueGrey900, accent:=Accent.DeepPurple400, textShade:=TextShade.WHITE)
         exportformatbox.SelectedItem = My.Settings.exportformat
         MaxResultBox.Text = My.Settings.maxresults
+        OnTopSettings.Checked = My.Settings.AboveEverything
     End Sub
 
     Private Sub OnlyIntForMaxResults(sender As Object, e As KeyPressEventArgs) Handles MaxResultBox.KeyPress

@@ -31,6 +31,11 @@ Namespace Controls
         Inherits Control
         Public Property Depth As Integer
         Public Property MouseState As MouseState
+
+        Public Sub New()
+            ' The designer gives it a half-transparent line colour.
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
     End Class
 
     Public Class MaterialCheckBox

@@ -33,13 +33,20 @@ Friend Module Ui
         Return True
     End Function
 
+    ''' <summary>Sets the settings' defaults, which Mono's Reset does not bring back once saved.</summary>
+    Friend Sub DefaultSettings()
+        TorriVel.My.Settings.exportformat = "EMF"
+        TorriVel.My.Settings.maxresults = 500
+        TorriVel.My.Settings.AboveEverything = True
+    End Sub
+
     ''' <summary>
     ''' Shows Main as the program starts it, with the default settings. Here the start-up path is
     ''' the test host's folder, so its icon folder is pointed at the IconSets shipped beside the tests.
     ''' </summary>
     Friend Function ShowMain() As Main
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", UpdatePort)
-        TorriVel.My.Settings.Reset()
+        DefaultSettings()
         Dim main As New Main()
         GetType(Main).GetField("IconFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, IconSets & "/")
         main.Show()
@@ -65,18 +72,26 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers each message box that opens from now on, on whichever thread it runs, and counts them.
+    ''' Runs the body while a timer of this thread, which ticks within modal loops too, hands each
+    ''' form of the named type that opens to the handler; returns how many it handled.
     ''' </summary>
-    Friend Function AnswerMessageBoxes(answer As DialogResult) As Func(Of Integer)
-        Dim answered As New HashSet(Of Form)
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    If answered.Add(box) Then box.BeginInvoke(Sub() box.DialogResult = answer)
-                Next
-            End Sub
-        timer.Start()
-        Return Function() answered.Count
+    Friend Function WhileOpening(typeName As String, handler As Action(Of Form), body As Action) As Integer
+        Dim handled As New HashSet(Of Form)
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = typeName).ToList()
+                        If handled.Add(form) Then handler(form)
+                    Next
+                End Sub
+            timer.Start()
+            body()
+        End Using
+        Return handled.Count
     End Function
+
+    ''' <summary>Answers a message box, which may run on another thread.</summary>
+    Friend Sub Answer(box As Form, answer As DialogResult)
+        box.BeginInvoke(Sub() box.DialogResult = answer)
+    End Sub
 End Module
