@@ -21,6 +21,7 @@ Public Class IconPlace
                             ' The metafile records to the temp file path and takes its reference
                             ' resolution from the screen's device context.
                             Using currentMetafile As New Drawing.Imaging.Metafile(tempEMF, rendererGraphic.GetHdc())
+                                rendererGraphic.ReleaseHdc()
                                 Using iconGraphic As Drawing.Graphics = Drawing.Graphics.FromImage(currentMetafile)
                                     ' Drawing through a Graphics on the metafile records vector
                                     ' commands rather than pixels. The file is only complete once
@@ -88,6 +89,7 @@ Public Class IconPlace
                 Dim iconDocument As SvgDocument = SvgDocument.Open(_iconPath)
                 Using rendererGraphic As Drawing.Graphics = Drawing.Graphics.FromHwndInternal(IntPtr.Zero)
                     Using currentMetafile As New Drawing.Imaging.Metafile(tempEMF, rendererGraphic.GetHdc())
+                        rendererGraphic.ReleaseHdc()
                         Using iconGraphic As Drawing.Graphics = Drawing.Graphics.FromImage(currentMetafile)
                             iconDocument.Draw(iconGraphic)
                         End Using
@@ -119,6 +121,7 @@ Public Class IconPlace
             Dim iconDocument As SvgDocument = SvgDocument.Open(_iconPath)
             Using rendererGraphic As Drawing.Graphics = Drawing.Graphics.FromHwndInternal(IntPtr.Zero)
                 Using currentMetafile As New Drawing.Imaging.Metafile(tempEMF, rendererGraphic.GetHdc())
+                    rendererGraphic.ReleaseHdc()
                     Using iconGraphic As Drawing.Graphics = Drawing.Graphics.FromImage(currentMetafile)
                         iconDocument.Draw(iconGraphic)
                     End Using
