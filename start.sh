@@ -1,6 +1,12 @@
 #!/usr/bin/env bash
-# Builds and starts TorriVel.
+# Builds and starts TorriVel. Its update check is taken by the stand-in update server
+# (stubs/UpdateServer), started here as the program's HTTP proxy on this machine, which answers
+# with the version given as the first argument: the program's own, 0.3.2, unless one is given.
 set -e
 cd "$(dirname "$0")"
 dotnet build src/TorriVel.vbproj -nologo -v q
-bash desktop.sh mono src/bin/Debug/net48/TorriVel.exe
+dotnet build stubs/UpdateServer -nologo -v q
+mono stubs/UpdateServer/bin/Debug/net48/UpdateServer.exe "${1:-0.3.2}" 8765 &
+server=$!
+trap 'kill $server' EXIT
+http_proxy=http://127.0.0.1:8765 bash desktop.sh mono src/bin/Debug/net48/TorriVel.exe
