@@ -15,7 +15,7 @@ Public Class MainTests
             main.SearchText.Text = ""
             AssertListed(main, Files("*"))
             main.SearchText.Text = "nosuchicon"
-            Assert.True(WaitFor(Function() main.NoImageBox.Visible AndAlso Not main.IconPanel.Visible), "wait1")
+            Assert.True(WaitFor(Function() main.NoImageBox.Visible AndAlso Not main.IconPanel.Visible))
         End Using
     End Sub
 
@@ -27,7 +27,7 @@ Public Class MainTests
             ' Every set of the menu finds icons of its own in the shipped IconSets.
             For Each item As ToolStripItem In main.IconSetMenu.Items
                 item.PerformClick()
-                Assert.True(WaitFor(Function() Not main.LoadEvent.Visible), "wait2")
+                Assert.True(WaitFor(Function() Not main.LoadEvent.Visible))
                 Assert.InRange(main.IconPanel.Controls.Count, 1, Files("*").Count() - 1)
             Next
             Raise(main.AllIcons, "OnClick", EventArgs.Empty)
@@ -43,10 +43,10 @@ Public Class MainTests
             main.WindowState = FormWindowState.Minimized
             Assert.True(WaitFor(Function() Not main.Visible))
             Assert.True(main.TrayIcon.Visible)
-            ' A left click on the tray icon as Mono raises it from the button's release: Click with
-            ' plain EventArgs, then MouseClick. (Mono's Visible stays False after this Show, which
-            ' the Resize handler's Hide undoes while the window is still minimised; on screen the
-            ' window is back.)
+            ' A left click on the tray icon, raised as Mono raises it from the button's release:
+            ' Click with plain EventArgs, then MouseClick. Mono's Visible stays False after the
+            ' handler's Show, which the Resize handler's Hide undoes while the window is still
+            ' minimised, though the window is back on screen; so the state tells.
             Raise(main.TrayIcon, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
             Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Normal))
             main.WindowState = FormWindowState.Minimized
