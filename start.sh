@@ -6,7 +6,8 @@ set -e
 cd "$(dirname "$0")"
 dotnet build src/TorriVel.vbproj -nologo -v q
 dotnet build stubs/UpdateServer -nologo -v q
-mono stubs/UpdateServer/bin/Debug/net48/UpdateServer.exe "${1:-0.3.2}" 8765 &
+port=8765
+mono stubs/UpdateServer/bin/Debug/net48/UpdateServer.exe "${1:-0.3.2}" $port &
 server=$!
 trap 'kill $server' EXIT
-http_proxy=http://127.0.0.1:8765 bash desktop.sh mono src/bin/Debug/net48/TorriVel.exe
+http_proxy=http://127.0.0.1:$port bash desktop.sh mono src/bin/Debug/net48/TorriVel.exe
