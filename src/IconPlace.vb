@@ -12,7 +12,7 @@ Public Class IconPlace
             Select Case My.Settings.exportformat
                 Case "EMF"
 
-                    Dim tempEMF As String = IO.Path.GetTempFileName
+                    Dim tempEMF As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid().ToString() & ".emf")
 
                     Try
 
@@ -37,8 +37,8 @@ Public Class IconPlace
                         IconBox.DoDragDrop(data:=GetDropFile(tempEMF), allowedEffects:=DragDropEffects.Copy)
 
                     Finally
-                        ' This also runs when the SVG fails to parse, so the empty file made by
-                        ' GetTempFileName is not left behind.
+                        ' This also runs when the SVG fails to parse or draw, so no partly written
+                        ' file is left behind.
                         IO.File.Delete(tempEMF)
                     End Try
 
@@ -70,19 +70,20 @@ Public Class IconPlace
     Private Shared Function GetBitmapFromSvg(filePath As String) As Drawing.Bitmap
 
         Dim iconDocument As SvgDocument = SvgDocument.Open(filePath)
-        ' Draw() with no arguments renders at the document's own size, so this fixes the preview
-        ' at 40 by 40 pixels.
+        ' Draw scales the drawing to the document's own size, so this fits it to the 40 by 40
+        ' pixel bitmap.
         iconDocument.Width = 40
         iconDocument.Height = 40
         Dim bitmap As New Bitmap(40, 40, Drawing.Imaging.PixelFormat.Format32bppPArgb)
 
-        Return iconDocument.Draw()
+        iconDocument.Draw(bitmap)
+        Return bitmap
 
     End Function
 
     Private Sub CopyToClipboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToClipboardToolStripMenuItem.Click
         If My.Settings.exportformat = "EMF" Then
-            Dim tempEMF As String = IO.Path.GetTempFileName
+            Dim tempEMF As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid().ToString() & ".emf")
 
             Try
 
@@ -99,8 +100,10 @@ Public Class IconPlace
                 Clipboard.Clear()
                 Clipboard.SetDataObject(data:=GetDropFile(tempEMF))
 
-            Finally
+            Catch
+                ' On success the file stays, since the clipboard only refers to it.
                 IO.File.Delete(tempEMF)
+                Throw
             End Try
         End If
         If My.Settings.exportformat = "SVG" Then
@@ -114,7 +117,7 @@ Public Class IconPlace
     End Sub
 
     Private Sub CopyEMFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyEMFToolStripMenuItem.Click
-        Dim tempEMF As String = IO.Path.GetTempFileName
+        Dim tempEMF As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid().ToString() & ".emf")
 
         Try
 
@@ -131,8 +134,10 @@ Public Class IconPlace
             Clipboard.Clear()
             Clipboard.SetDataObject(data:=GetDropFile(tempEMF))
 
-        Finally
+        Catch
+            ' On success the file stays, since the clipboard only refers to it.
             IO.File.Delete(tempEMF)
+            Throw
         End Try
     End Sub
 

@@ -11,8 +11,15 @@ Public Class ExportTests
             Assert.Equal(svg, copied(icon.CopySVGToolStripMenuItem))
             Assert.Equal(svg & ".png", copied(icon.CopyPNGToolStripMenuItem))
             Assert.True(IO.File.Exists(svg & ".png"))
-            ' The EMF is drawn to a temp file, deleted once it has been handed over.
-            Assert.StartsWith(IO.Path.GetTempPath(), copied(icon.CopyEMFToolStripMenuItem))
+            ' The EMF is drawn to a temp .emf file, which stays there for the paste.
+            Dim copiedEmf = Sub(item As ToolStripItem)
+                                Dim emf = copied(item)
+                                Assert.StartsWith(IO.Path.GetTempPath(), emf)
+                                Assert.Equal(".emf", IO.Path.GetExtension(emf))
+                                Assert.True(IO.File.Exists(emf))
+                                IO.File.Delete(emf)
+                            End Sub
+            copiedEmf(icon.CopyEMFToolStripMenuItem)
 
             ' Copy to Clipboard follows the saved export format.
             TorriVel.My.Settings.exportformat = "SVG"
@@ -20,7 +27,7 @@ Public Class ExportTests
             TorriVel.My.Settings.exportformat = "PNG"
             Assert.Equal(svg & ".png", copied(icon.CopyToClipboardToolStripMenuItem))
             TorriVel.My.Settings.exportformat = "EMF"
-            Assert.StartsWith(IO.Path.GetTempPath(), copied(icon.CopyToClipboardToolStripMenuItem))
+            copiedEmf(icon.CopyToClipboardToolStripMenuItem)
         End Using
     End Sub
 End Class
