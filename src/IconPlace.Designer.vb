@@ -9,6 +9,8 @@ Partial Class IconPlace
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The context menu is made outside the components container, so it goes here.
+            If disposing Then IconContextMenu.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

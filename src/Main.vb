@@ -52,19 +52,18 @@ Public Class Main
         FileNumber = 0
 
         If custom = True Then
-            ' The count covers only files directly in IconFolder, while SearchFiles also walks
-            ' every subfolder. The name goes into the pattern as typed, so * and ? in the search
-            ' box act as wildcards.
-            FileNumber += Directory.GetFiles(IconFolder, "*" & name & "*.svg").Count()
+            ' The name goes into the pattern as typed, so * and ? in the search box act as
+            ' wildcards.
             SearchFiles("*" & name & "*.svg", IconFolder, FilesFound)
         Else
             ' A three-character extension pattern like *.svg also matches longer extensions that
             ' begin with svg, such as .svgz.
-            FileNumber += Directory.GetFiles(IconFolder, "*.svg").Count()
             SearchFiles("*.svg", IconFolder, FilesFound)
         End If
+        ' The count covers every subfolder that SearchFiles walks.
+        FileNumber += FilesFound.Count
 
-        ' The empty view and the progress maximum come from FileNumber, not from FilesFound.Count.
+        ' The empty view and the progress maximum come from FileNumber.
         If FileNumber = 0 Then
             NoImageBox.Visible = True
             IconPanel.Visible = False
@@ -358,7 +357,11 @@ Public Class Main
     Public Async Sub SearchForIcons(name As String, ct As CancellationToken)
         searchWatch.Start()
         Dim FilesFound As New ArrayList()
+        Dim shownIcons = IconPanel.Controls.Cast(Of Control)().ToArray()
         IconPanel.Controls.Clear()
+        For Each shownIcon In shownIcons
+            shownIcon.Dispose()
+        Next
         LoadEvent.Visible = True
         LoadEvent.Value = 0
 
@@ -371,19 +374,20 @@ Public Class Main
                     LoadEvent.PerformStep()
                     ' Each icon awaits a short delay, which lets the UI repaint and handle typing
                     ' or clicks between icons.
-                    Await GetIcons(file)
+                    Await GetIcons(file, ct)
                 Next
                 LoadEvent.Visible = False
             Catch ex As Exception
                 Console.WriteLine(ex.ToString())
             End Try
         Else
-            SearchForPing(True, FilesFound, name)
             Try
+                ' A name with a character that no file name may hold makes the directory calls throw.
+                SearchForPing(True, FilesFound, name)
                 For Each file As String In FilesFound
                     ct.ThrowIfCancellationRequested()
                     LoadEvent.PerformStep()
-                    Await GetIcons(file)
+                    Await GetIcons(file, ct)
                 Next
                 LoadEvent.Visible = False
             Catch ex As Exception
@@ -395,8 +399,10 @@ Public Class Main
         searchWatch.Stop()
     End Sub
 
-    Public Async Function GetIcons(file As String) As Task
+    Public Async Function GetIcons(file As String, ct As CancellationToken) As Task
         Await Task.Delay(1)
+        ' A newer search may have cleared the panel during the delay.
+        ct.ThrowIfCancellationRequested()
 
         ' PerformStep runs before this check. With maxresults 50, icons are added at values 1
         ' through 50, and at 51 the search is cancelled, giving 50 icons.

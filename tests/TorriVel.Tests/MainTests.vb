@@ -1,3 +1,5 @@
+Imports System.IO
+
 Public Class MainTests
     <Fact>
     Public Sub StartListsTheIconsOfIconSets()
@@ -16,14 +18,38 @@ Public Class MainTests
             AssertListed(main, Files("*"))
             main.SearchText.Text = "nosuchicon"
             Assert.True(WaitFor(Function() main.NoImageBox.Visible AndAlso Not main.IconPanel.Visible))
+            ' A character that no file name may hold finds nothing, and nothing escapes the search.
+            Assert.Null(Escaped(Sub() main.SearchForIcons("a/b", Threading.CancellationToken.None)))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub IconsInSubfoldersAloneAreListed()
+        Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(Path.Combine(folder, "set"))
+        For Each file In Files("*star*")
+            IO.File.Copy(Path.Combine(IconSets, file), Path.Combine(folder, "set", file))
+        Next
+        Using main = ShowMain()
+            SetIconFolder(main, folder & "/")
+            Raise(main.AllIcons, "OnClick", EventArgs.Empty)
+            AssertListed(main, Directory.GetFiles(Path.Combine(folder, "set")).Select(Function(f) Path.GetFileName(f)))
+            Assert.True(main.IconPanel.Visible)
+            Assert.False(main.NoImageBox.Visible)
+        End Using
+        Directory.Delete(folder, True)
     End Sub
 
     <Fact>
     Public Sub IconSetMenuListsOneSetAndAllIconsListsAll()
         Using main = ShowMain()
+            Dim shown = main.IconPanel.Controls.Cast(Of IconPlace)().First()
+            ' A search started while another awaits its first icon lists only its own icons.
+            main.OcticonsToolStripMenuItem.PerformClick()
             main.FeatherToolStripMenuItem.PerformClick()
             AssertListed(main, Files("*feather*"))
+            ' The icons of an earlier search are disposed, menus too, not only taken off the panel.
+            Assert.True(shown.IsDisposed AndAlso shown.IconContextMenu.IsDisposed)
             ' Every set of the menu finds icons of its own in the shipped IconSets.
             For Each item As ToolStripItem In main.IconSetMenu.Items
                 item.PerformClick()
@@ -71,4 +97,33 @@ Public Class MainTests
             Assert.False(timedOut)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Runs the body under a synchronization context that catches what an async sub throws, which
+    ''' Mono's message loop would swallow; returns it.
+    ''' </summary>
+    Private Shared Function Escaped(body As Action) As Exception
+        Dim context As New CatchingContext()
+        Dim previous = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(context)
+        Try
+            body()
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(previous)
+        End Try
+        Return context.Caught
+    End Function
+
+    Private Class CatchingContext
+        Inherits Threading.SynchronizationContext
+        Public Caught As Exception
+
+        Public Overrides Sub Post(d As Threading.SendOrPostCallback, state As Object)
+            Try
+                d(state)
+            Catch ex As Exception
+                Caught = ex
+            End Try
+        End Sub
+    End Class
 End Class

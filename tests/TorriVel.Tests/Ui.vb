@@ -48,11 +48,15 @@ Friend Module Ui
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", UpdatePort)
         DefaultSettings()
         Dim main As New Main()
-        GetType(Main).GetField("IconFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, IconSets & "/")
+        SetIconFolder(main, IconSets & "/")
         main.Show()
         AssertListed(main, Files("*"))
         Return main
     End Function
+
+    Friend Sub SetIconFolder(main As Main, folder As String)
+        GetType(Main).GetField("IconFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, folder)
+    End Sub
 
     ''' <summary>The SVG files of IconSets whose names fit the pattern, in the order the folder gives them.</summary>
     Friend Function Files(pattern As String) As IEnumerable(Of String)
