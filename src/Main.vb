@@ -29,8 +29,7 @@ Public Class Main
         UpdateCheck.RunWorkerAsync()
 
         ' Start Search
-        Dim ct = New Threading.CancellationTokenSource()
-        cts = ct
+        cts = New Threading.CancellationTokenSource()
         ' cts must be assigned here before any text or menu handler runs, because those handlers
         ' read cts.Token without a Nothing check.
         SearchForIcons("all", cts.Token)
@@ -94,8 +93,7 @@ Public Class Main
             If cts.Token <> Nothing Then
                 cts.Cancel()
             End If
-            Dim ct = New Threading.CancellationTokenSource
-            cts = ct
+            cts = New Threading.CancellationTokenSource
             SearchForIcons("all", cts.Token)
             SearchTrigger.Stop()
         Else
@@ -115,8 +113,7 @@ Public Class Main
             If cts.Token <> Nothing Then
                 cts.Cancel()
             End If
-            Dim ct = New Threading.CancellationTokenSource
-            cts = ct
+            cts = New Threading.CancellationTokenSource
             'Search text
             SearchForIcons(SearchText.Text, cts.Token)
         Else
@@ -211,8 +208,7 @@ Public Class Main
             ' source is reachable.
             cts.Cancel()
         End If
-        Dim ct = New Threading.CancellationTokenSource
-        cts = ct
+        cts = New Threading.CancellationTokenSource
         Modus = searchString
         SearchForIcons(Modus, cts.Token)
     End Sub
