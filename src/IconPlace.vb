@@ -154,11 +154,8 @@ Public Class IconPlace
     Private Function GetDropFile(iconPathString As String) As DataObject
 
         Dim dragObj As New DataObject()
-        Dim pathFiles As New List(Of String) From {
-            New IO.FileInfo(iconPathString).FullName
-        }
         Dim dropList As New Specialized.StringCollection
-        dropList.AddRange(pathFiles.ToArray())
+        dropList.Add(New IO.FileInfo(iconPathString).FullName)
         dragObj.SetFileDropList(dropList)
 
         Return dragObj
