@@ -47,7 +47,7 @@ Public Class Main
     End Sub
 
 
-    Public Sub SearchForPing(custom As Boolean, FilesFound As ArrayList, name As String)
+    Public Sub FindIconFiles(custom As Boolean, FilesFound As ArrayList, name As String)
         FileNumber = 0
 
         If custom = True Then
@@ -363,7 +363,7 @@ Public Class Main
 
         ' Typing exactly all in the search box also takes this branch and lists every icon.
         If name = "all" Then
-            SearchForPing(False, FilesFound, name)
+            FindIconFiles(False, FilesFound, name)
             Try
                 For Each file As String In FilesFound
                     ct.ThrowIfCancellationRequested()
@@ -379,7 +379,7 @@ Public Class Main
         Else
             Try
                 ' A name with a character that no file name may hold makes the directory calls throw.
-                SearchForPing(True, FilesFound, name)
+                FindIconFiles(True, FilesFound, name)
                 For Each file As String In FilesFound
                     ct.ThrowIfCancellationRequested()
                     LoadEvent.PerformStep()
