@@ -48,8 +48,6 @@ Public Class Main
 
 
     Public Sub FindIconFiles(custom As Boolean, FilesFound As ArrayList, name As String)
-        FileNumber = 0
-
         If custom = True Then
             ' The name goes into the pattern as typed, so * and ? in the search box act as
             ' wildcards.
@@ -60,7 +58,7 @@ Public Class Main
             SearchFiles("*.svg", IconFolder, FilesFound)
         End If
         ' The count covers every subfolder that SearchFiles walks.
-        FileNumber += FilesFound.Count
+        FileNumber = FilesFound.Count
 
         ' The empty view and the progress maximum come from FileNumber.
         If FileNumber = 0 Then
